@@ -34,6 +34,7 @@ Partial Public Class frmMain
         ' Must follow InitializeComponent, because mSkins is created there and would still be
         ' Nothing before it.
         InitializeSkins()
+        SpellCheckerHelper.AddDictionaries(Me.CoreDicStorage)
 
         ' Ayuda a realizar el diagnóstico del inicio de la aplicación
         ' suponiendo que si ocurre una excepción aquí, se produce un error'

@@ -18,8 +18,6 @@ Imports System.Globalization
 Partial Public Class frmMain
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Property lblZoom As Object
-
 #Region "Form Events"
     ''' <summary>
     ''' Splash must already be assigned when this runs. The splash reaches 50% before the Load event

@@ -10,7 +10,6 @@ Partial Class frmMain
         Dim BorderInfo1 As DevExpress.XtraRichEdit.Model.BorderInfo = New DevExpress.XtraRichEdit.Model.BorderInfo()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Dim OptionsSpelling1 As DevExpress.XtraSpellChecker.OptionsSpelling = New DevExpress.XtraSpellChecker.OptionsSpelling()
-        Dim SpellCheckerOpenOfficeDictionary1 As DevExpress.XtraSpellChecker.SpellCheckerOpenOfficeDictionary = New DevExpress.XtraSpellChecker.SpellCheckerOpenOfficeDictionary()
         Dim SuperToolTip1 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
         Dim ToolTipTitleItem1 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
         Dim ToolTipItem1 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
@@ -1682,12 +1681,6 @@ Partial Class frmMain
         '
         'CoreDicStorage
         '
-        SpellCheckerOpenOfficeDictionary1.CacheKey = Nothing
-        SpellCheckerOpenOfficeDictionary1.Culture = New System.Globalization.CultureInfo("en-US")
-        SpellCheckerOpenOfficeDictionary1.DictionaryPath = "D:\Dortanix\Verbum\Verbum\bin\Debug\Dictionaries\en_US.dic"
-        SpellCheckerOpenOfficeDictionary1.Encoding = CType(resources.GetObject("SpellCheckerOpenOfficeDictionary1.Encoding"), System.Text.Encoding)
-        SpellCheckerOpenOfficeDictionary1.GrammarPath = "D:\Dortanix\Verbum\Verbum\bin\Debug\Dictionaries\en_US.aff"
-        Me.CoreDicStorage.Dictionaries.Add(SpellCheckerOpenOfficeDictionary1)
         '
         'Bar1
         '

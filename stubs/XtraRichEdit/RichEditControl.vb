@@ -1,0 +1,114 @@
+' Stand-in for DevExpress.XtraRichEdit (the DevExpress suite can't be had here): a rich text
+' control that wraps a WinForms RichTextBox, the real text engine here. Written from src/.
+Namespace DevExpress.XtraRichEdit
+
+    Public Class RichEditUnhandledExceptionEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal exception As Exception)
+            Me.Exception = exception
+        End Sub
+        Public ReadOnly Property Exception As Exception
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub RichEditUnhandledExceptionEventHandler(ByVal sender As Object, ByVal e As RichEditUnhandledExceptionEventArgs)
+
+    Public Class HeaderFooterEditingEventArgs
+        Inherits EventArgs
+    End Class
+
+    Public Delegate Sub HeaderFooterEditingEventHandler(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
+
+    Public Class RichEditView
+        Public Property ZoomFactor As Single = 1.0F
+    End Class
+
+    Public Class RichEditControl
+        Inherits UserControl
+
+        Public Event UnhandledException As RichEditUnhandledExceptionEventHandler
+        Public Event ZoomChanged As EventHandler
+        Public Event SelectionChanged As EventHandler
+        Public Event ReadOnlyChanged As EventHandler
+        Public Event StartHeaderFooterEditing As HeaderFooterEditingEventHandler
+        Public Event FinishHeaderFooterEditing As HeaderFooterEditingEventHandler
+
+        Private ReadOnly mTextBox As New RichTextBox() With {.Dock = DockStyle.Fill}
+
+        Public Sub New()
+            Controls.Add(mTextBox)
+        End Sub
+
+        ''' <summary>The text engine: the WinForms RichTextBox this control wraps.</summary>
+        Friend ReadOnly Property RichTextBox As RichTextBox
+            Get
+                Return mTextBox
+            End Get
+        End Property
+
+        Public Property MenuManager As Object
+        Public Property SpellChecker As DevExpress.XtraSpellChecker.SpellChecker
+        Public ReadOnly Property ActiveView As New RichEditView()
+        Public Property [ReadOnly] As Boolean
+
+        Public Sub CreateNewDocument()
+            mTextBox.Clear()
+        End Sub
+
+        Public Function IsSelectionInTable() As Boolean
+            Return False
+        End Function
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraRichEdit.Commands
+    Public Class SelectAllCommand
+        Private ReadOnly mControl As RichEditControl
+        Public Sub New(ByVal control As RichEditControl)
+            mControl = control
+        End Sub
+        Public Sub Execute()
+            mControl.RichTextBox.SelectAll()
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraRichEdit.Model
+    Public Enum BorderLineStyle
+        None
+        [Single]
+    End Enum
+
+    Public Class BorderInfo
+        Public Property Color As Color
+        Public Property Frame As Boolean
+        Public Property Offset As Integer
+        Public Property Shadow As Boolean
+        Public Property Style As BorderLineStyle
+        Public Property Width As Integer
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraRichEdit.Design
+    Public Class RepositoryItemRichEditFontSizeEdit
+        Inherits DevExpress.XtraEditors.Repository.RepositoryItem
+        Public Property Control As RichEditControl
+    End Class
+
+    Public Class RepositoryItemRichEditStyleEdit
+        Inherits DevExpress.XtraEditors.Repository.RepositoryItem
+        Public Property Control As RichEditControl
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraRichEdit.Forms.Design
+    Public Class RepositoryItemBorderLineStyle
+        Inherits DevExpress.XtraEditors.Repository.RepositoryItem
+        Public Property Control As RichEditControl
+    End Class
+
+    Public Class RepositoryItemBorderLineWeight
+        Inherits DevExpress.XtraEditors.Repository.RepositoryItem
+        Public Property Control As RichEditControl
+    End Class
+End Namespace
