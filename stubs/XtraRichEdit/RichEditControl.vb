@@ -23,20 +23,19 @@ Namespace DevExpress.XtraRichEdit
         Public Property ZoomFactor As Single = 1.0F
     End Class
 
-    Public Class RichEditControl
+    Partial Public Class RichEditControl
         Inherits UserControl
 
         Public Event UnhandledException As RichEditUnhandledExceptionEventHandler
         Public Event ZoomChanged As EventHandler
-        Public Event SelectionChanged As EventHandler
-        Public Event ReadOnlyChanged As EventHandler
-        Public Event StartHeaderFooterEditing As HeaderFooterEditingEventHandler
-        Public Event FinishHeaderFooterEditing As HeaderFooterEditingEventHandler
 
         Private ReadOnly mTextBox As New RichTextBox() With {.Dock = DockStyle.Fill}
 
         Public Sub New()
             Controls.Add(mTextBox)
+            RegisterTableCommands()
+            RegisterHeaderFooterCommands()
+            RegisterPageCommands()
         End Sub
 
         ''' <summary>The text engine: the WinForms RichTextBox this control wraps.</summary>
@@ -49,15 +48,18 @@ Namespace DevExpress.XtraRichEdit
         Public Property MenuManager As Object
         Public Property SpellChecker As DevExpress.XtraSpellChecker.SpellChecker
         Public ReadOnly Property ActiveView As New RichEditView()
-        Public Property [ReadOnly] As Boolean
+
+        ''' <summary>
+        ''' The commands that the bar items run, by the item's type name less "Item" (FileOpenItem
+        ''' runs "FileOpen"). The argument is the EditValue of an edit item, else Nothing. Each
+        ''' part of this class registers its own from the constructor.
+        ''' </summary>
+        Friend ReadOnly Property Commands As New Dictionary(Of String, Action(Of Object))
 
         Public Sub CreateNewDocument()
             mTextBox.Clear()
+            ClearHeaderFooter()
         End Sub
-
-        Public Function IsSelectionInTable() As Boolean
-            Return False
-        End Function
     End Class
 End Namespace
 
