@@ -19,6 +19,28 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoHeight As Boolean = True
         Public ReadOnly Property Buttons As New DevExpress.XtraEditors.Controls.EditorButtonCollection()
 
+        ''' <summary>Makes the control that a bar shows in place for the item.</summary>
+        Protected Friend Overridable Function CreateEditor(ByVal item As DevExpress.XtraBars.BarEditItem) As Control
+            Return New TextBox()
+        End Function
+
+        ''' <summary>Shows in the editor a value that code gave the item.</summary>
+        Protected Friend Overridable Sub ShowEditValue(ByVal editor As Control, ByVal value As Object)
+            editor.Text = If(value Is Nothing, "", value.ToString())
+        End Sub
+
+        ''' <summary>
+        ''' A user's new value: raises EditValueChanging and, unless a handler cancels it, gives it
+        ''' to the item, which raises EditValueChanged.
+        ''' </summary>
+        Friend Sub CommitValue(ByVal item As DevExpress.XtraBars.BarEditItem, ByVal newValue As Object)
+            Dim e As New DevExpress.XtraEditors.Controls.ChangingEventArgs(item.EditValue, newValue)
+            RaiseEvent EditValueChanging(item, e)
+            If e.Cancel Then Return
+            item.EditValue = e.NewValue
+            RaiseEvent EditValueChanged(item, EventArgs.Empty)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

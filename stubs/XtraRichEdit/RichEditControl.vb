@@ -56,6 +56,22 @@ Namespace DevExpress.XtraRichEdit
         ''' </summary>
         Friend ReadOnly Property Commands As New Dictionary(Of String, Action(Of Object))
 
+        ''' <summary>
+        ''' Runs a registered command. A command that throws raises UnhandledException; the
+        ''' exception goes on only when no handler marks it handled.
+        ''' </summary>
+        Friend Sub RunCommand(ByVal name As String, ByVal value As Object)
+            Dim command As Action(Of Object) = Nothing
+            If Not Commands.TryGetValue(name, command) Then Return
+            Try
+                command(value)
+            Catch ex As Exception
+                Dim e As New RichEditUnhandledExceptionEventArgs(ex)
+                RaiseEvent UnhandledException(Me, e)
+                If Not e.Handled Then Throw
+            End Try
+        End Sub
+
         Public Sub CreateNewDocument()
             mTextBox.Clear()
             ClearHeaderFooter()
