@@ -1,5 +1,7 @@
 ' Stand-in for DevExpress.XtraRichEdit (the DevExpress suite can't be had here): a rich text
 ' control that wraps a WinForms RichTextBox, the real text engine here. Written from src/.
+Imports System.IO
+
 Namespace DevExpress.XtraRichEdit
 
     Public Class RichEditUnhandledExceptionEventArgs
@@ -19,8 +21,26 @@ Namespace DevExpress.XtraRichEdit
 
     Public Delegate Sub HeaderFooterEditingEventHandler(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
 
+    ''' <summary>A view of the document (print layout, draft, simple) with its own zoom.</summary>
     Public Class RichEditView
-        Public Property ZoomFactor As Single = 1.0F
+        Private ReadOnly mControl As RichEditControl
+        Private mZoomFactor As Single = 1.0F
+
+        Friend Sub New(ByVal control As RichEditControl)
+            mControl = control
+        End Sub
+
+        ''' <summary>The zoom of this view; the document shows it while this is the active view.</summary>
+        Public Property ZoomFactor As Single
+            Get
+                Return mZoomFactor
+            End Get
+            Set(ByVal value As Single)
+                If value = mZoomFactor Then Return
+                mZoomFactor = value
+                If mControl.ActiveView Is Me Then mControl.ShowZoom()
+            End Set
+        End Property
     End Class
 
     Partial Public Class RichEditControl
@@ -28,11 +48,25 @@ Namespace DevExpress.XtraRichEdit
 
         Public Event UnhandledException As RichEditUnhandledExceptionEventHandler
         Public Event ZoomChanged As EventHandler
+        ''' <summary>Raised when a state that bar items show changes outside the selection (the view).</summary>
+        Friend Event StateChanged As EventHandler
 
-        Private ReadOnly mTextBox As New RichTextBox() With {.Dock = DockStyle.Fill}
+        Private ReadOnly mTextBox As New RichTextBox() With {.Dock = DockStyle.Fill, .HideSelection = False}
+        Private mActiveView As RichEditView
+        Private mFileName As String
+        ''' <summary>The documents before the changes that code made (Undo) and after those undone (Redo).</summary>
+        Private ReadOnly mUndo As New Stack(Of Tuple(Of String, Integer, Integer)), mRedo As New Stack(Of Tuple(Of String, Integer, Integer))
+        Private mChanging As Boolean
+
+        ''' <summary>The sizes of the font size combo, which grow and shrink font step through.</summary>
+        Friend Shared ReadOnly FontSizes As Single() = {8, 9, 10, 11, 12, 14, 16, 18, 20, 22, 24, 26, 28, 36, 48, 72}
+        Private Const FileFilter As String = "Rich Text Format (*.rtf)|*.rtf|Plain Text (*.txt)|*.txt|All Files (*.*)|*.*"
 
         Public Sub New()
             Controls.Add(mTextBox)
+            ' What the user types next can't be redone over
+            AddHandler mTextBox.TextChanged, Sub(s, e) If Not mChanging Then mRedo.Clear()
+            RegisterEditingCommands()
             RegisterTableCommands()
             RegisterHeaderFooterCommands()
             RegisterPageCommands()
@@ -47,7 +81,12 @@ Namespace DevExpress.XtraRichEdit
 
         Public Property MenuManager As Object
         Public Property SpellChecker As DevExpress.XtraSpellChecker.SpellChecker
-        Public ReadOnly Property ActiveView As New RichEditView()
+
+        Public ReadOnly Property ActiveView As RichEditView
+            Get
+                Return mActiveView
+            End Get
+        End Property
 
         ''' <summary>
         ''' The commands that the bar items run, by the item's type name less "Item" (FileOpenItem
@@ -55,6 +94,12 @@ Namespace DevExpress.XtraRichEdit
         ''' part of this class registers its own from the constructor.
         ''' </summary>
         Friend ReadOnly Property Commands As New Dictionary(Of String, Action(Of Object))
+
+        ''' <summary>
+        ''' What the bar items of a command show, by command name: Checked of a check item, the
+        ''' EditValue of an edit item (Nothing when the selection mixes values).
+        ''' </summary>
+        Friend ReadOnly Property States As New Dictionary(Of String, Func(Of Object))
 
         ''' <summary>
         ''' Runs a registered command. A command that throws raises UnhandledException; the
@@ -72,9 +117,247 @@ Namespace DevExpress.XtraRichEdit
             End Try
         End Sub
 
+        ''' <summary>Empties the document: text, formatting, undo history and file name.</summary>
         Public Sub CreateNewDocument()
-            mTextBox.Clear()
+            ResetDocument()
+            mFileName = Nothing
             ClearHeaderFooter()
+        End Sub
+
+        Private Sub ResetDocument()
+            mTextBox.Clear()
+            ' Mono's RichTextBox loses its caret after a deletion and Clear; placing it again mends that.
+            mTextBox.Select(0, 0)
+            mTextBox.SelectionFont = mTextBox.Font
+            mTextBox.SelectionColor = mTextBox.ForeColor
+            mTextBox.SelectionBackColor = mTextBox.BackColor
+            mTextBox.SelectionAlignment = HorizontalAlignment.Left
+            mTextBox.ClearUndo()
+            mUndo.Clear()
+            mRedo.Clear()
+        End Sub
+
+        Private Sub RegisterEditingCommands()
+            Dim box = mTextBox
+            Commands("FileOpen") = Sub(v) OpenDocument()
+            Commands("FileSave") = Sub(v) SaveDocument(mFileName)
+            Commands("FileSaveAs") = Sub(v) SaveDocument(Nothing)
+            Commands("Undo") = Sub(v) If box.CanUndo Then Quietly(AddressOf box.Undo) Else Restore(mUndo, mRedo)
+            Commands("Redo") = Sub(v) If box.CanRedo Then Quietly(AddressOf box.Redo) Else Restore(mRedo, mUndo)
+            Edit("Cut", Sub(v) box.Cut())
+            Commands("Copy") = Sub(v) box.Copy()
+            Edit("Paste", Sub(v) box.Paste())
+            Commands("Find") = Sub(v) FindReplaceForm.Open(Me, False)
+            Commands("Replace") = Sub(v) FindReplaceForm.Open(Me, True)
+
+            Edit("ChangeFontName", Sub(v) If v IsNot Nothing Then ChangeFont(Function(f) New Font(CStr(v), f.Size, f.Style)))
+            Edit("ChangeFontSize", Sub(v) If v IsNot Nothing Then ChangeFont(Function(f) New Font(f.FontFamily, CSng(v), f.Style)))
+            Edit("FontSizeIncrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, 1), f.Style)))
+            Edit("FontSizeDecrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, -1), f.Style)))
+            Edit("ChangeFontColor", Sub(v) PickColor(box.SelectionColor, Sub(c) box.SelectionColor = c))
+            Edit("ChangeFontBackColor", Sub(v) PickColor(box.SelectionBackColor, Sub(c) box.SelectionBackColor = c))
+            For Each style In {FontStyle.Bold, FontStyle.Italic, FontStyle.Underline, FontStyle.Strikeout}
+                Dim s = style
+                Edit("ToggleFont" & s.ToString(), Sub(v) ToggleStyle(s))
+                States("ToggleFont" & s.ToString()) = Function() If(SelectedFont()?.Style.HasFlag(s), False)
+            Next
+            Edit("MakeTextUpperCase", Sub(v) ChangeCase(Function(c) Char.ToUpper(c)))
+            Edit("MakeTextLowerCase", Sub(v) ChangeCase(Function(c) Char.ToLower(c)))
+            Edit("ToggleTextCase", Sub(v) ChangeCase(Function(c) If(Char.IsUpper(c), Char.ToLower(c), Char.ToUpper(c))))
+            States("ToggleTextCase") = Function() False
+            Edit("ClearFormatting", Sub(v) ForEachRun(Sub(f)
+                                                          box.SelectionFont = box.Font
+                                                          box.SelectionColor = box.ForeColor
+                                                          box.SelectionBackColor = box.BackColor
+                                                      End Sub))
+            Edit("ShowFontForm", Sub(v) ShowFontForm())
+            States("ChangeFontName") = Function() SelectedFont()?.Name
+            States("ChangeFontSize") = Function() SelectedFont()?.SizeInPoints
+
+            For Each align In {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}
+                Dim a = align
+                Edit("ToggleParagraphAlignment" & a.ToString(), Sub(v) box.SelectionAlignment = a)
+                States("ToggleParagraphAlignment" & a.ToString()) = Function() box.SelectionAlignment = a
+            Next
+
+            Commands("ZoomIn") = Sub(v) ActiveView.ZoomFactor = CSng(Math.Min(5, Math.Round(ActiveView.ZoomFactor + 0.1, 2)))
+            Commands("ZoomOut") = Sub(v) ActiveView.ZoomFactor = CSng(Math.Max(0.1, Math.Round(ActiveView.ZoomFactor - 0.1, 2)))
+            For Each viewCommand In {"SwitchToPrintLayoutView", "SwitchToDraftView", "SwitchToSimpleView"}
+                Dim view As New RichEditView(Me)
+                If mActiveView Is Nothing Then mActiveView = view ' print layout
+                Commands(viewCommand) = Sub(v) SwitchView(view)
+                States(viewCommand) = Function() mActiveView Is view
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Registers a command that changes the document: it does nothing while the document is
+        ''' read-only, and Undo takes it back.
+        ''' </summary>
+        Private Sub Edit(ByVal name As String, ByVal command As Action(Of Object))
+            Commands(name) = Sub(v) If Not mTextBox.ReadOnly Then Change(Sub() command(v))
+        End Sub
+
+        ''' <summary>
+        ''' Makes a change by code that Undo can take back. A Mono RichTextBox keeps only what is
+        ''' typed in its own undo history, which changes by code would leave pointing at the wrong
+        ''' text: so the document before the change is kept here, and that history starts again.
+        ''' </summary>
+        Friend Sub Change(ByVal work As Action)
+            Dim before = Snapshot()
+            Quietly(work)
+            If mTextBox.Rtf = before.Item1 Then Return
+            mUndo.Push(before)
+            mRedo.Clear()
+            mTextBox.ClearUndo()
+        End Sub
+
+        ''' <summary>Does work whose text changes are no new typing (which would end Redo).</summary>
+        Private Sub Quietly(ByVal work As Action)
+            mChanging = True
+            Try
+                work()
+            Finally
+                mChanging = False
+            End Try
+        End Sub
+
+        Private Function Snapshot() As Tuple(Of String, Integer, Integer)
+            Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectionLength)
+        End Function
+
+        ''' <summary>Goes back (or forth) to a kept document, keeping the present one the other way.</summary>
+        Private Sub Restore(ByVal from As Stack(Of Tuple(Of String, Integer, Integer)), ByVal into As Stack(Of Tuple(Of String, Integer, Integer)))
+            If from.Count = 0 Then Return
+            into.Push(Snapshot())
+            Dim kept = from.Pop()
+            Quietly(Sub() mTextBox.Rtf = kept.Item1)
+            mTextBox.Select(kept.Item2, kept.Item3)
+            mTextBox.ClearUndo()
+        End Sub
+
+        Private Sub OpenDocument()
+            Using dialog As New OpenFileDialog() With {.Filter = FileFilter}
+                If dialog.ShowDialog(FindForm()) <> DialogResult.OK Then Return
+                Dim text = File.ReadAllText(dialog.FileName)
+                Dim plain = IsPlainText(dialog.FileName)
+                ' A Mono RichTextBox takes any text for RTF; a file that isn't RTF can't be read as one.
+                If Not plain AndAlso Not text.StartsWith("{\rtf") Then Throw New FormatException("The file " & dialog.FileName & " is not a valid RTF document.")
+                ResetDocument()
+                If plain Then mTextBox.Text = text Else mTextBox.Rtf = text
+                mTextBox.Select(0, 0)
+                mTextBox.ClearUndo()
+                mFileName = dialog.FileName
+            End Using
+        End Sub
+
+        ''' <summary>Saves to the file, or to one the user names when there is none.</summary>
+        Private Sub SaveDocument(ByVal fileName As String)
+            If String.IsNullOrEmpty(fileName) Then
+                Using dialog As New SaveFileDialog() With {.Filter = FileFilter, .DefaultExt = "rtf", .FileName = Path.GetFileName(mFileName)}
+                    If dialog.ShowDialog(FindForm()) <> DialogResult.OK Then Return
+                    fileName = dialog.FileName
+                End Using
+            End If
+            mTextBox.SaveFile(fileName, If(IsPlainText(fileName), RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
+            mFileName = fileName
+        End Sub
+
+        Private Shared Function IsPlainText(ByVal fileName As String) As Boolean
+            Return fileName.EndsWith(".txt", StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        ''' <summary>Runs act with the font of the selection, or of each run of one font when it mixes fonts.</summary>
+        Private Sub ForEachRun(ByVal act As Action(Of Font))
+            Dim start = mTextBox.SelectionStart, length = mTextBox.SelectionLength, font = SelectedFont()
+            If font IsNot Nothing Then
+                act(font)
+                Return
+            End If
+            Dim i = start
+            Do While i < start + length
+                mTextBox.Select(i, 1)
+                font = mTextBox.SelectionFont
+                Dim j = i + 1
+                Do While j < start + length
+                    mTextBox.Select(j, 1)
+                    If Not font.Equals(mTextBox.SelectionFont) Then Exit Do
+                    j += 1
+                Loop
+                mTextBox.Select(i, j - i)
+                act(font)
+                i = j
+            Loop
+            mTextBox.Select(start, length)
+        End Sub
+
+        ''' <summary>
+        ''' The selection's font, Nothing when it mixes fonts. After SelectAll a Mono RichTextBox
+        ''' reports the font of the text's start for the whole, until all is selected again by Select.
+        ''' </summary>
+        Private Function SelectedFont() As Font
+            If mTextBox.SelectionLength > 0 AndAlso mTextBox.SelectionLength = mTextBox.TextLength Then mTextBox.Select(0, mTextBox.TextLength)
+            Return mTextBox.SelectionFont
+        End Function
+
+        Private Sub ChangeFont(ByVal change As Func(Of Font, Font))
+            ForEachRun(Sub(f) mTextBox.SelectionFont = change(f))
+        End Sub
+
+        ''' <summary>Removes the style when all the selection has it, else gives it to all.</summary>
+        Private Sub ToggleStyle(ByVal style As FontStyle)
+            Dim all = True
+            ForEachRun(Sub(f) all = all AndAlso f.Style.HasFlag(style))
+            ChangeFont(Function(f) New Font(f, If(all, f.Style And Not style, f.Style Or style)))
+        End Sub
+
+        ''' <summary>The next size of the size list up (direction 1) or down (-1).</summary>
+        Private Shared Function StepSize(ByVal size As Single, ByVal direction As Integer) As Single
+            If direction > 0 Then Return FontSizes.Where(Function(s) s > size).DefaultIfEmpty(size + 10).First()
+            Return FontSizes.Where(Function(s) s < size).DefaultIfEmpty(Math.Max(1, size - 1)).Last()
+        End Function
+
+        ''' <summary>Converts the selected letters one by one, so each keeps its own formatting.</summary>
+        Private Sub ChangeCase(ByVal convert As Func(Of Char, Char))
+            Dim start = mTextBox.SelectionStart, text = mTextBox.SelectedText
+            For i = 0 To text.Length - 1
+                Dim c = convert(text(i))
+                If c = text(i) Then Continue For
+                mTextBox.Select(start + i, 1)
+                Dim font = mTextBox.SelectionFont, color = mTextBox.SelectionColor, back = mTextBox.SelectionBackColor
+                mTextBox.SelectedText = c
+                mTextBox.Select(start + i, 1) ' Mono gives a typed letter the format of the one before
+                mTextBox.SelectionFont = font
+                mTextBox.SelectionColor = color
+                mTextBox.SelectionBackColor = back
+            Next
+            mTextBox.Select(start, text.Length)
+        End Sub
+
+        Private Sub PickColor(ByVal current As Color, ByVal apply As Action(Of Color))
+            Using dialog As New ColorDialog() With {.Color = current}
+                If dialog.ShowDialog(FindForm()) = DialogResult.OK Then apply(dialog.Color)
+            End Using
+        End Sub
+
+        Private Sub ShowFontForm()
+            Using dialog As New FontDialog() With {.Font = If(SelectedFont(), mTextBox.Font), .ShowColor = True, .Color = mTextBox.SelectionColor}
+                If dialog.ShowDialog(FindForm()) <> DialogResult.OK Then Return
+                mTextBox.SelectionFont = dialog.Font
+                mTextBox.SelectionColor = dialog.Color
+            End Using
+        End Sub
+
+        ''' <summary>Shows the view, checks its item, and shows its zoom (raising ZoomChanged after the bar has been told).</summary>
+        Private Sub SwitchView(ByVal view As RichEditView)
+            mActiveView = view
+            RaiseEvent StateChanged(Me, EventArgs.Empty)
+            ShowZoom()
+        End Sub
+
+        Friend Sub ShowZoom()
+            mTextBox.ZoomFactor = mActiveView.ZoomFactor
+            RaiseEvent ZoomChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 End Namespace
@@ -108,9 +391,21 @@ Namespace DevExpress.XtraRichEdit.Model
 End Namespace
 
 Namespace DevExpress.XtraRichEdit.Design
+    ''' <summary>The font size combo: a pick of a size, or a size typed and Enter, commits it.</summary>
     Public Class RepositoryItemRichEditFontSizeEdit
         Inherits DevExpress.XtraEditors.Repository.RepositoryItem
         Public Property Control As RichEditControl
+
+        Protected Friend Overrides Function CreateEditor(ByVal item As DevExpress.XtraBars.BarEditItem) As System.Windows.Forms.Control
+            Dim combo As New ComboBox() With {.Width = 50}
+            combo.Items.AddRange(RichEditControl.FontSizes.Cast(Of Object)().ToArray())
+            AddHandler combo.SelectedIndexChanged, Sub(s, e) If combo.SelectedIndex >= 0 Then CommitValue(item, combo.SelectedItem)
+            AddHandler combo.KeyDown, Sub(s, e)
+                                          Dim size As Single
+                                          If e.KeyCode = Keys.Enter AndAlso Single.TryParse(combo.Text, size) AndAlso size > 0 Then CommitValue(item, size)
+                                      End Sub
+            Return combo
+        End Function
     End Class
 
     Public Class RepositoryItemRichEditStyleEdit
