@@ -267,4 +267,24 @@ Public Class EditingTests
             Assert.Contains(form.ChangeTextCaseItem1, enabled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FormattingAcrossLinesStaysInTheSelectionAndKeepsEachRunsStyle()
+        Using form = AppStart.StartMainForm()
+            Dim box = Doc(form)
+            box.SelectedText = "one" & vbLf & "two" & vbLf & "three"
+            box.Select(4, 2)
+            form.ToggleFontItalicItem1.PerformClick()
+            box.Select(0, 9) ' to the "t" of three, over two line breaks and a mixed line
+            form.ToggleFontBoldItem1.PerformClick()
+            Dim styles = Enumerable.Range(0, box.TextLength).Select(Function(i)
+                                                                        box.Select(i, 1)
+                                                                        Return box.SelectionFont.Style
+                                                                    End Function).ToArray()
+            Assert.Equal(FontStyle.Bold Or FontStyle.Italic, styles(4))
+            Assert.Equal(FontStyle.Bold, styles(6))
+            Assert.Equal(FontStyle.Bold, styles(8))
+            Assert.Equal(FontStyle.Regular, styles(9))
+        End Using
+    End Sub
 End Class

@@ -54,7 +54,7 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Selects the next match after the selection, going round to the start.</summary>
         Private Sub FindNext()
             If mFind.Text = "" Then Return
-            Dim at = IndexOf(mBox.SelectionStart + mBox.SelectionLength)
+            Dim at = IndexOf(mBox.SelectionStart + mBox.SelectedText.Length)
             If at < 0 Then at = IndexOf(0)
             If at < 0 Then
                 MessageBox.Show(Me, "The search item was not found.", Text)

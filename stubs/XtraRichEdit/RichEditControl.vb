@@ -154,8 +154,8 @@ Namespace DevExpress.XtraRichEdit
             Edit("ChangeFontSize", Sub(v) If v IsNot Nothing Then ChangeFont(Function(f) New Font(f.FontFamily, CSng(v), f.Style)))
             Edit("FontSizeIncrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, 1), f.Style)))
             Edit("FontSizeDecrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, -1), f.Style)))
-            Edit("ChangeFontColor", Sub(v) PickColor(box.SelectionColor, Sub(c) box.SelectionColor = c))
-            Edit("ChangeFontBackColor", Sub(v) PickColor(box.SelectionBackColor, Sub(c) box.SelectionBackColor = c))
+            Edit("ChangeFontColor", Sub(v) PickColor(box.SelectionColor, Sub(c) ForEachRun(Sub(f) box.SelectionColor = c)))
+            Edit("ChangeFontBackColor", Sub(v) PickColor(box.SelectionBackColor, Sub(c) ForEachRun(Sub(f) box.SelectionBackColor = c)))
             For Each style In {FontStyle.Bold, FontStyle.Italic, FontStyle.Underline, FontStyle.Strikeout}
                 Dim s = style
                 Edit("ToggleFont" & s.ToString(), Sub(v) ToggleStyle(s))
@@ -223,7 +223,7 @@ Namespace DevExpress.XtraRichEdit
         End Sub
 
         Private Function Snapshot() As Tuple(Of String, Integer, Integer)
-            Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectionLength)
+            Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectedText.Length)
         End Function
 
         ''' <summary>Goes back (or forth) to a kept document, keeping the present one the other way.</summary>
@@ -267,36 +267,50 @@ Namespace DevExpress.XtraRichEdit
             Return fileName.EndsWith(".txt", StringComparison.OrdinalIgnoreCase)
         End Function
 
-        ''' <summary>Runs act with the font of the selection, or of each run of one font when it mixes fonts.</summary>
+        ''' <summary>
+        ''' Runs act with the font of each run of one font in the selection, selecting the run. A run
+        ''' stays within a line: a Mono RichTextBox counts a line break twice when it formats a
+        ''' selection, so formatting across one reaches past the selection's end, and it tells a
+        ''' mixed font only within a line.
+        ''' </summary>
         Private Sub ForEachRun(ByVal act As Action(Of Font))
-            Dim start = mTextBox.SelectionStart, length = mTextBox.SelectionLength, font = SelectedFont()
-            If font IsNot Nothing Then
-                act(font)
+            Dim start = mTextBox.SelectionStart, text = mTextBox.SelectedText
+            If text = "" Then
+                If mTextBox.SelectionFont IsNot Nothing Then act(mTextBox.SelectionFont)
                 Return
             End If
-            Dim i = start
-            Do While i < start + length
-                mTextBox.Select(i, 1)
-                font = mTextBox.SelectionFont
-                Dim j = i + 1
-                Do While j < start + length
-                    mTextBox.Select(j, 1)
-                    If Not font.Equals(mTextBox.SelectionFont) Then Exit Do
-                    j += 1
+            Dim lineStart = start
+            For Each line In text.Split(CChar(vbLf))
+                Dim i = 0
+                Do While i < line.Length
+                    mTextBox.Select(lineStart + i, line.Length - i)
+                    Dim font = mTextBox.SelectionFont, j = line.Length
+                    If font Is Nothing Then
+                        mTextBox.Select(lineStart + i, 1)
+                        font = mTextBox.SelectionFont
+                        j = i + 1
+                        Do While j < line.Length
+                            mTextBox.Select(lineStart + j, 1)
+                            If Not font.Equals(mTextBox.SelectionFont) Then Exit Do
+                            j += 1
+                        Loop
+                        mTextBox.Select(lineStart + i, j - i)
+                    End If
+                    act(font)
+                    i = j
                 Loop
-                mTextBox.Select(i, j - i)
-                act(font)
-                i = j
-            Loop
-            mTextBox.Select(start, length)
+                lineStart += line.Length + 1
+            Next
+            mTextBox.Select(start, text.Length)
         End Sub
 
         ''' <summary>
         ''' The selection's font, Nothing when it mixes fonts. After SelectAll a Mono RichTextBox
         ''' reports the font of the text's start for the whole, until all is selected again by Select.
+        ''' Its SelectionLength counts each line break twice: the selected text has the true length.
         ''' </summary>
         Private Function SelectedFont() As Font
-            If mTextBox.SelectionLength > 0 AndAlso mTextBox.SelectionLength = mTextBox.TextLength Then mTextBox.Select(0, mTextBox.TextLength)
+            If mTextBox.SelectedText.Length > 0 AndAlso mTextBox.SelectedText.Length = mTextBox.TextLength Then mTextBox.Select(0, mTextBox.TextLength)
             Return mTextBox.SelectionFont
         End Function
 
@@ -343,8 +357,10 @@ Namespace DevExpress.XtraRichEdit
         Private Sub ShowFontForm()
             Using dialog As New FontDialog() With {.Font = If(SelectedFont(), mTextBox.Font), .ShowColor = True, .Color = mTextBox.SelectionColor}
                 If dialog.ShowDialog(FindForm()) <> DialogResult.OK Then Return
-                mTextBox.SelectionFont = dialog.Font
-                mTextBox.SelectionColor = dialog.Color
+                ForEachRun(Sub(f)
+                               mTextBox.SelectionFont = dialog.Font
+                               mTextBox.SelectionColor = dialog.Color
+                           End Sub)
             End Using
         End Sub
 
