@@ -244,6 +244,7 @@ Namespace DevExpress.XtraRichEdit
                 ' A Mono RichTextBox takes any text for RTF; a file that isn't RTF can't be read as one.
                 If Not plain AndAlso Not text.StartsWith("{\rtf") Then Throw New FormatException("The file " & dialog.FileName & " is not a valid RTF document.")
                 ResetDocument()
+                ClearHeaderFooter()
                 If plain Then mTextBox.Text = text Else mTextBox.Rtf = text
                 mTextBox.Select(0, 0)
                 mTextBox.ClearUndo()

@@ -5,8 +5,6 @@ Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports DevExpress.XtraRichEdit
 
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Verbum.Tests")>
-
 Namespace DevExpress.XtraSpellChecker
 
     Public Enum SpellCheckMode
