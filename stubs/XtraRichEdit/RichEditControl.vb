@@ -404,6 +404,11 @@ Namespace DevExpress.XtraRichEdit.Model
         Public Property Shadow As Boolean
         Public Property Style As BorderLineStyle
         Public Property Width As Integer
+
+        ''' <summary>What the line style combo shows for it.</summary>
+        Public Overrides Function ToString() As String
+            Return Style.ToString()
+        End Function
     End Class
 End Namespace
 
