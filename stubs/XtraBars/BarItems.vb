@@ -159,7 +159,7 @@ Namespace DevExpress.XtraBars
     ''' <summary>A drop-down menu of the links added to it.</summary>
     Public Class BarSubItem
         Inherits BarItem
-        Public ReadOnly Property LinksPersistInfo As New LinksInfo()
+        Public ReadOnly Property LinksPersistInfo As New List(Of LinkPersistInfo)
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection(Me)
         Public Property MenuDrawMode As MenuDrawMode
 
@@ -282,12 +282,4 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class LinksInfo
-        Inherits System.Collections.ObjectModel.Collection(Of LinkPersistInfo)
-        Public Sub AddRange(ByVal links As LinkPersistInfo())
-            For Each l In links
-                Add(l)
-            Next
-        End Sub
-    End Class
 End Namespace

@@ -42,7 +42,7 @@ Namespace DevExpress.XtraBars
         Public Property FloatLocation As Point
         Public Property FloatSize As Size
         Public ReadOnly Property OptionsBar As New BarOptions()
-        Public ReadOnly Property LinksPersistInfo As New LinksInfo()
+        Public ReadOnly Property LinksPersistInfo As New List(Of LinkPersistInfo)
         Public Property Manager As BarManager
 
         ''' <summary>The strip that shows the bar, once the manager built it.</summary>
@@ -63,26 +63,13 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class Bars
-        Inherits System.Collections.ObjectModel.Collection(Of Bar)
+        Inherits List(Of Bar)
         Friend Sub New(ByVal manager As BarManager)
             Me.Manager = manager
         End Sub
         Public ReadOnly Property Manager As BarManager
-        Public Sub AddRange(ByVal bars As Bar())
-            For Each b In bars
-                Add(b)
-            Next
-        End Sub
     End Class
 
-    Public Class BarItems
-        Inherits System.Collections.ObjectModel.Collection(Of BarItem)
-        Public Sub AddRange(ByVal items As BarItem())
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
-    End Class
 
     Public Class BarManagerCategory
         Public Sub New(ByVal name As String, ByVal guid As Guid)
@@ -93,14 +80,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Guid As Guid
     End Class
 
-    Public Class BarManagerCategoryCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BarManagerCategory)
-        Public Sub AddRange(ByVal categories As BarManagerCategory())
-            For Each c In categories
-                Add(c)
-            Next
-        End Sub
-    End Class
 
     ''' <summary>
     ''' One edge of the form that docked bars are placed in: lays its strips out in rows (by DockRow,
@@ -157,10 +136,10 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public ReadOnly Property Bars As Bars = New Bars(Me)
-        Public ReadOnly Property Items As New BarItems()
-        Public ReadOnly Property Categories As New BarManagerCategoryCollection()
+        Public ReadOnly Property Items As New List(Of BarItem)
+        Public ReadOnly Property Categories As New List(Of BarManagerCategory)
         Public ReadOnly Property DockControls As New List(Of BarDockControl)
-        Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
+        Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
         Public Property Form As Control
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar

@@ -15,14 +15,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public ReadOnly Property Kind As ButtonPredefines
     End Class
 
-    Public Class EditorButtonCollection
-        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
-        Public Sub AddRange(ByVal buttons As EditorButton())
-            For Each b In buttons
-                Add(b)
-            Next
-        End Sub
-    End Class
 
     Public Delegate Sub ChangingEventHandler(ByVal sender As Object, ByVal e As ChangingEventArgs)
 

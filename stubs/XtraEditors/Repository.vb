@@ -17,7 +17,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
-        Public ReadOnly Property Buttons As New DevExpress.XtraEditors.Controls.EditorButtonCollection()
+        Public ReadOnly Property Buttons As New List(Of DevExpress.XtraEditors.Controls.EditorButton)
 
         ''' <summary>Makes the control that a bar shows in place for the item.</summary>
         Protected Friend Overridable Function CreateEditor(ByVal item As DevExpress.XtraBars.BarEditItem) As Control
@@ -48,14 +48,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
     End Class
 
-    Public Class RepositoryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
-        Public Sub AddRange(ByVal items As RepositoryItem())
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
-    End Class
 
     ''' <summary>A TrackBar; moving it commits its value.</summary>
     Public Class RepositoryItemZoomTrackBar
