@@ -25,4 +25,9 @@ Public Module AppStart
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>The text of the main window's document: the RichTextBox inside DocMain.</summary>
+    Public Function Document(ByVal form As Verbum.frmMain) As RichTextBox
+        Return form.DocMain.Controls.OfType(Of RichTextBox)().Single()
+    End Function
 End Module

@@ -2,14 +2,10 @@ Imports System.Drawing
 
 ''' <summary>Header and footer, tables, protection, page setup and printing, run on DocMain as a user runs them.</summary>
 Public Class DocumentTests
-    Private Shared Function Doc(ByVal form As Verbum.frmMain) As RichTextBox
-        Return form.DocMain.Controls.OfType(Of RichTextBox)().Single()
-    End Function
-
     <Fact>
     Public Sub HeaderAndFooterAreEditedApartFromTheBodyAndKeptUntilNew()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Body"
             form.iEditPageHeader.PerformClick()
             Assert.True(form.HFBar.Visible)
@@ -34,7 +30,7 @@ Public Class DocumentTests
     <Fact>
     Public Sub TableBarFollowsTheCaretAndRowsColumnsAndTableChange()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             Dim table = Function() box.Text.Replace(vbTab, "")
             Assert.False(form.TableBar.Visible)
             box.SelectedText = "Intro"
@@ -66,10 +62,10 @@ Public Class DocumentTests
     Public Sub ProtectMakesTheDocumentReadOnlyAndGreysSpellingUntilUnprotect()
         Using form = AppStart.StartMainForm()
             form.ProtectDocumentItem1.PerformClick()
-            Assert.True(Doc(form).ReadOnly)
+            Assert.True(Document(form).ReadOnly)
             Assert.False(form.iSpellCheck.Enabled OrElse form.iSpellAUT.Enabled)
             form.UnprotectDocumentItem1.PerformClick()
-            Assert.False(Doc(form).ReadOnly)
+            Assert.False(Document(form).ReadOnly)
             Assert.True(form.iSpellCheck.Enabled AndAlso form.iSpellAUT.Enabled)
         End Using
     End Sub
@@ -87,7 +83,7 @@ Public Class DocumentTests
     <Fact>
     Public Sub PreviewShowsHeaderBodyAndFooterOnPagesOfThePageSetup()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Body text"
             form.iEditPageHeader.PerformClick()
             box.SelectedText = "Head"

@@ -4,10 +4,6 @@ Imports System.Reflection
 
 ''' <summary>The editing commands of the menus and bars, run on DocMain as a user runs them.</summary>
 Public Class EditingTests
-    Private Shared Function Doc(ByVal form As Verbum.frmMain) As RichTextBox
-        Return form.DocMain.Controls.OfType(Of RichTextBox)().First()
-    End Function
-
     ''' <summary>The editors that the bars host (font size combo, zoom track bar).</summary>
     Private Shared Function Hosted(Of T As Control)(ByVal form As Verbum.frmMain) As IEnumerable(Of T)
         Return {form.barDockControlTop, form.barDockControlBottom}.SelectMany(Function(d) d.Controls.OfType(Of ToolStrip)()) _
@@ -21,7 +17,7 @@ Public Class EditingTests
     <Fact>
     Public Sub NewEmptiesTextAndFormatting()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Some text"
             box.SelectAll()
             form.ToggleFontBoldItem1.PerformClick()
@@ -42,7 +38,7 @@ Public Class EditingTests
         Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim rtf = Path.Combine(dir, "doc.rtf"), txt = Path.Combine(dir, "doc.txt"), bad = Path.Combine(dir, "bad.rtf")
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Hello"
             Modal.Answer(Sub(d) Modal.TypeFileName(d, rtf))
             form.BtnSave.PerformClick() ' never saved: asks for a name
@@ -83,7 +79,7 @@ Public Class EditingTests
     <Fact>
     Public Sub UndoRedoCutCopyPasteSelectAllFindAndReplace()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "one two"
             form.BtnUndo.PerformClick()
             Assert.Equal("", box.Text)
@@ -130,7 +126,7 @@ Public Class EditingTests
     <Fact>
     Public Sub FontBarFormatsTheSelection()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Hello World"
             box.Select(0, 5)
             For Each item In {form.ToggleFontBoldItem1, form.ToggleFontItalicItem1, form.ToggleFontUnderlineItem1, form.ToggleFontStrikeoutItem1}
@@ -200,7 +196,7 @@ Public Class EditingTests
     <Fact>
     Public Sub AlignLeftCenterRight()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "Line"
             For Each pair In {(form.ToggleParagraphAlignmentCenterItem1, HorizontalAlignment.Center), (form.ToggleParagraphAlignmentRightItem1, HorizontalAlignment.Right), (form.ToggleParagraphAlignmentLeftItem1, HorizontalAlignment.Left)}
                 pair.Item1.PerformClick()
@@ -217,7 +213,7 @@ Public Class EditingTests
             Dim track = Hosted(Of TrackBar)(form).Single()
             track.Value = 150 ' dragged
             Assert.Equal(1.5F, form.DocMain.ActiveView.ZoomFactor)
-            Assert.Equal(1.5F, Doc(form).ZoomFactor)
+            Assert.Equal(1.5F, Document(form).ZoomFactor)
             Assert.Equal("150%", form.BtnZoom.Caption)
             form.BtnZoomIn.PerformClick()
             Assert.Equal(160, track.Value)
@@ -271,7 +267,7 @@ Public Class EditingTests
     <Fact>
     Public Sub FormattingAcrossLinesStaysInTheSelectionAndKeepsEachRunsStyle()
         Using form = AppStart.StartMainForm()
-            Dim box = Doc(form)
+            Dim box = Document(form)
             box.SelectedText = "one" & vbLf & "two" & vbLf & "three"
             box.Select(4, 2)
             form.ToggleFontItalicItem1.PerformClick()

@@ -18,10 +18,6 @@ Public Class SpellingTests
                      End Sub)
     End Sub
 
-    Private Shared Function Document(ByVal form As Verbum.frmMain) As RichTextBox
-        Return CType(form.DocMain.Controls(0), RichTextBox)
-    End Function
-
     Private Shared Sub Pump(ByVal milliseconds As Integer)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
         While DateTime.Now < until
