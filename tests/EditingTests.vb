@@ -250,7 +250,7 @@ Public Class EditingTests
             Assert.All(form.CoreRichBarController.BarItems, Sub(i) Assert.NotEqual("", i.Caption))
             Assert.Equal("&Save", form.BtnSave.Caption) ' the designer gave none
             Assert.Equal("Open...", form.BtnOpen.Caption) ' the designer's
-            Dim disabled As DevExpress.XtraBars.BarItem() = {form.ToggleFontSuperscriptItem1, form.ToggleFontDoubleUnderlineItem1,
+            Dim disabled As DevExpress.XtraBars.BarItem() = {form.ToggleFontSuperscriptItem1, form.ToggleFontDoubleUnderlineItem1, form.ChangeFontBackColorItem1,
                 form.ToggleParagraphAlignmentJustifyItem1, form.ToggleBulletedListItem1, form.IncreaseIndentItem1, form.ComboStyle,
                 form.BtnShowHorizRuler, form.InsertPictureItem1, form.iInsPNo, form.ToggleTableCellsAllBordersItem1, form.BtnMergeTbCells,
                 form.BtnShowSplitTbCells, form.iTCTopLeftAli, form.ChangeRangeEditingPermissionsItem1, form.iLnTPrev}
@@ -258,7 +258,7 @@ Public Class EditingTests
             form.ToggleFontSuperscriptItem1.PerformClick()
             Assert.False(form.ToggleFontSuperscriptItem1.Checked)
             Dim enabled = form.CoreRichBarController.BarItems.Where(Function(i) i.Enabled).ToList()
-            Assert.Equal(form.CoreRichBarController.BarItems.Count - 69, enabled.Count)
+            Assert.Equal(form.CoreRichBarController.BarItems.Count - 70, enabled.Count)
             Assert.Contains(form.ToggleFontBoldItem1, enabled)
             Assert.Contains(form.ChangeTextCaseItem1, enabled)
         End Using

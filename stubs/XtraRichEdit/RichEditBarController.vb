@@ -88,7 +88,7 @@ Namespace DevExpress.XtraRichEdit.UI
 
         ''' <summary>Commands that need a page-layout engine, which a RichTextBox lacks.</summary>
         Private Shared ReadOnly Unsupported As New HashSet(Of String)((
-            "ToggleFontDoubleUnderline ToggleFontDoubleStrikeout ToggleFontSuperscript ToggleFontSubscript " &
+            "ToggleFontDoubleUnderline ToggleFontDoubleStrikeout ChangeFontBackColor ToggleFontSuperscript ToggleFontSubscript " &
             "ToggleParagraphAlignmentJustify ChangeParagraphLineSpacing SetSingleParagraphSpacing " &
             "SetSesquialteralParagraphSpacing SetDoubleParagraphSpacing ShowLineSpacingForm " &
             "AddSpacingBeforeParagraph RemoveSpacingBeforeParagraph AddSpacingAfterParagraph RemoveSpacingAfterParagraph " &

@@ -155,7 +155,6 @@ Namespace DevExpress.XtraRichEdit
             Edit("FontSizeIncrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, 1), f.Style)))
             Edit("FontSizeDecrease", Sub(v) ChangeFont(Function(f) New Font(f.FontFamily, StepSize(f.Size, -1), f.Style)))
             Edit("ChangeFontColor", Sub(v) PickColor(box.SelectionColor, Sub(c) ForEachRun(Sub(f) box.SelectionColor = c)))
-            Edit("ChangeFontBackColor", Sub(v) PickColor(box.SelectionBackColor, Sub(c) ForEachRun(Sub(f) box.SelectionBackColor = c)))
             For Each style In {FontStyle.Bold, FontStyle.Italic, FontStyle.Underline, FontStyle.Strikeout}
                 Dim s = style
                 Edit("ToggleFont" & s.ToString(), Sub(v) ToggleStyle(s))

@@ -188,7 +188,7 @@ Namespace DevExpress.XtraSpellChecker
         ''' <summary>Draws a red wavy line under each marked word that is in view.</summary>
         Private Sub PaintMarks()
             If mMarks.Count = 0 Then Return
-            Dim height = CInt(mBox.Font.Height * mBox.ZoomFactor)
+            Dim height = mBox.Font.Height
             Dim first = mBox.GetCharIndexFromPosition(Point.Empty)
             Dim last = mBox.GetCharIndexFromPosition(New Point(mBox.ClientSize.Width, mBox.ClientSize.Height))
             Using g = mBox.CreateGraphics()
