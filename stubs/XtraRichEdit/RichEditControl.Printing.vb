@@ -53,30 +53,37 @@ Namespace DevExpress.XtraRichEdit
                                                       mPrintParts = PageParts()
                                                       mPrintFrom = 0
                                                   End Sub
+            ' Mono's printer Graphics draws a unit as a point (1/72 in), though its page bounds are in
+            ' hundredths of an inch; so the page is painted in points, on the paper PrintNow gave.
             AddHandler mPrintDocument.PrintPage, Sub(s, e)
-                                                     mPrintFrom = PaintPage(e.Graphics, e.PageBounds, e.MarginBounds, mPrintParts, mPrintFrom)
+                                                     Dim paper = e.PageSettings.PaperSize
+                                                     mPrintFrom = PaintPage(e.Graphics, paper.Width, paper.Height, 0.72F, mPrintParts, mPrintFrom)
                                                      e.HasMorePages = mPrintFrom < mPrintParts(1).Length
                                                  End Sub
         End Sub
 
-        ''' <summary>Prints at once; with no printer installed the PrintDocument throws InvalidPrinterException.</summary>
+        ''' <summary>
+        ''' Prints at once; with no printer installed the PrintDocument throws InvalidPrinterException.
+        ''' A landscape page goes out as the turned paper, upright: given Landscape, Mono hands CUPS its
+        ''' landscape option, and CUPS then turns each page after the first once more.
+        ''' </summary>
         Private Sub PrintNow()
+            Dim paper = mPrintDocument.DefaultPageSettings.PaperSize
+            Dim narrow = Math.Min(paper.Width, paper.Height), tall = Math.Max(paper.Width, paper.Height)
+            mPrintDocument.DefaultPageSettings.PaperSize = New PaperSize(paper.PaperName, If(mLandscape, tall, narrow), If(mLandscape, narrow, tall))
             mPrintDocument.DefaultPageSettings.Margins = CType(mMargins.Clone(), Margins)
-            mPrintDocument.DefaultPageSettings.Landscape = mLandscape
             mPrintDocument.Print()
         End Sub
 
         ''' <summary>The pages on US Letter paper (8.5 x 11 in) of the page setup, at 100 pixels an inch.</summary>
         Private Function PreviewPages() As List(Of Bitmap)
-            Dim page As New Rectangle(0, 0, If(mLandscape, 1100, 850), If(mLandscape, 850, 1100))
-            Dim margins = Rectangle.FromLTRB(mMargins.Left, mMargins.Top, page.Width - mMargins.Right, page.Height - mMargins.Bottom)
             Dim parts = PageParts(), from = 0, pages As New List(Of Bitmap)
             Do
-                Dim image As New Bitmap(page.Width, page.Height)
+                Dim image As New Bitmap(If(mLandscape, 1100, 850), If(mLandscape, 850, 1100))
                 image.SetResolution(100, 100)
                 Using g = Graphics.FromImage(image)
                     g.Clear(Color.White)
-                    from = PaintPage(g, page, margins, parts, from)
+                    from = PaintPage(g, image.Width, image.Height, 1, parts, from)
                 End Using
                 pages.Add(image)
             Loop While from < parts(1).Length
@@ -84,14 +91,18 @@ Namespace DevExpress.XtraRichEdit
         End Function
 
         ''' <summary>
-        ''' Paints one page: the header in the top margin, the body's plain text from the given index
-        ''' wrapped in the margins, the footer in the bottom margin. Returns where the next page begins.
+        ''' Paints one page (width and height in hundredths of an inch) in units of scale hundredths of an
+        ''' inch: the header in the top margin, the body's plain text from the given index wrapped in the
+        ''' margins, the footer in the bottom margin. Returns where the next page begins.
         ''' </summary>
-        Private Function PaintPage(ByVal g As Graphics, ByVal page As Rectangle, ByVal margins As Rectangle, ByVal parts As String(), ByVal from As Integer) As Integer
+        Private Function PaintPage(ByVal g As Graphics, ByVal width As Integer, ByVal height As Integer, ByVal scale As Single, ByVal parts As String(), ByVal from As Integer) As Integer
+            Dim page As New RectangleF(0, 0, width * scale, height * scale)
+            Dim margins = RectangleF.FromLTRB(mMargins.Left * scale, mMargins.Top * scale, page.Width - mMargins.Right * scale, page.Height - mMargins.Bottom * scale)
             Dim font = mTextBox.Font
-            Using centred As New StringFormat() With {.LineAlignment = StringAlignment.Center},
-                  body As New StringFormat(StringFormatFlags.LineLimit)
-                body.SetTabStops(0, {50.0F}) ' half an inch, in the page unit (a hundredth of an inch)
+            ' NoClip: on Mono's printer Graphics a string's clip stays on and cuts the strings drawn after it.
+            Using centred As New StringFormat(StringFormatFlags.NoClip) With {.LineAlignment = StringAlignment.Center},
+                  body As New StringFormat(StringFormatFlags.LineLimit Or StringFormatFlags.NoClip)
+                body.SetTabStops(0, {50 * scale}) ' half an inch
                 g.DrawString(parts(0), font, Brushes.Black, RectangleF.FromLTRB(margins.Left, page.Top, margins.Right, margins.Top), centred)
                 g.DrawString(parts(2), font, Brushes.Black, RectangleF.FromLTRB(margins.Left, margins.Bottom, margins.Right, page.Bottom), centred)
                 Dim rest = parts(1).Substring(from), fitted, lines As Integer
