@@ -338,12 +338,11 @@ Namespace DevExpress.XtraRichEdit
                 Dim c = convert(text(i))
                 If c = text(i) Then Continue For
                 mTextBox.Select(start + i, 1)
-                Dim font = mTextBox.SelectionFont, color = mTextBox.SelectionColor, back = mTextBox.SelectionBackColor
+                Dim font = mTextBox.SelectionFont, color = mTextBox.SelectionColor
                 mTextBox.SelectedText = c
                 mTextBox.Select(start + i, 1) ' Mono gives a typed letter the format of the one before
                 mTextBox.SelectionFont = font
                 mTextBox.SelectionColor = color
-                mTextBox.SelectionBackColor = back
             Next
             mTextBox.Select(start, text.Length)
         End Sub
