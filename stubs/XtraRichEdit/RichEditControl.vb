@@ -308,10 +308,17 @@ Namespace DevExpress.XtraRichEdit
         ''' The selection's font, Nothing when it mixes fonts. After SelectAll a Mono RichTextBox
         ''' reports the font of the text's start for the whole, until all is selected again by Select.
         ''' Its SelectionLength counts each line break twice: the selected text has the true length.
+        ''' After some deletions and replacements it loses its caret, and reading the font throws,
+        ''' until the selection is placed again.
         ''' </summary>
         Private Function SelectedFont() As Font
             If mTextBox.SelectedText.Length > 0 AndAlso mTextBox.SelectedText.Length = mTextBox.TextLength Then mTextBox.Select(0, mTextBox.TextLength)
-            Return mTextBox.SelectionFont
+            Try
+                Return mTextBox.SelectionFont
+            Catch ex As NullReferenceException
+                mTextBox.Select(mTextBox.SelectionStart, mTextBox.SelectedText.Length)
+                Return mTextBox.SelectionFont
+            End Try
         End Function
 
         Private Sub ChangeFont(ByVal change As Func(Of Font, Font))
