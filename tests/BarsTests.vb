@@ -47,6 +47,12 @@ Public Class BarsTests
             pressEnter()
             Assert.Equal(14, Convert.ToInt32(form.BarCalculator.EditValue))
             Assert.Equal("14", box.Text)
+            box.Text = "100000*100000" ' past Int32
+            pressEnter()
+            Assert.Equal("10000000000", box.Text)
+            box.Text = "7/2+0.25"
+            pressEnter()
+            Assert.Equal("3.75", box.Text)
         End Using
     End Sub
 

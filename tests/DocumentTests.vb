@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.IO
 
 ''' <summary>Header and footer, tables, protection, page setup and printing, run on DocMain as a user runs them.</summary>
 Public Class DocumentTests
@@ -6,18 +7,24 @@ Public Class DocumentTests
     Public Sub HeaderAndFooterAreEditedApartFromTheBodyAndKeptUntilNew()
         Using form = AppStart.StartMainForm()
             Dim box = Document(form)
-            box.SelectedText = "Body"
+            box.SelectedText = "Body" & vbLf
+            form.BtnSelectAll.PerformClick()
             form.iEditPageHeader.PerformClick()
             Assert.True(form.HFBar.Visible)
             Assert.Equal("", box.Text)
             box.SelectedText = "Head"
+            Dim saved = Path.GetTempFileName() & ".txt"
+            Modal.Answer(Sub(d) Modal.TypeFileName(d, saved))
+            form.BtnSaveAs.PerformClick() ' the body, while the header is edited
+            Assert.Equal("Body" & vbLf, File.ReadAllText(saved))
+            File.Delete(saved)
             form.iGoPFooter.PerformClick()
             box.SelectedText = "Foot"
             form.iGoPHF.PerformClick()
             Assert.Equal("Head", box.Text)
             form.ClosePageHeaderFooterItem1.PerformClick()
             Assert.False(form.HFBar.Visible)
-            Assert.Equal("Body", box.Text)
+            Assert.Equal("Body" & vbLf, box.Text)
             form.iEditPageFooter.PerformClick()
             Assert.Equal("Foot", box.Text)
             form.BtnNew.PerformClick()
@@ -55,17 +62,24 @@ Public Class DocumentTests
             form.BtnDeleteTable.PerformClick()
             Assert.Equal("Intro", box.Text)
             Assert.False(form.TableBar.Visible)
+            form.BtnUndo.PerformClick() ' one table command at a time
+            Assert.Equal("Intro" & vbLf & "|||" & vbLf & "|||", table())
         End Using
     End Sub
 
     <Fact>
     Public Sub ProtectMakesTheDocumentReadOnlyAndGreysSpellingUntilUnprotect()
         Using form = AppStart.StartMainForm()
+            Document(form).SelectedText = "abc"
             form.ProtectDocumentItem1.PerformClick()
             Assert.True(Document(form).ReadOnly)
             Assert.False(form.iSpellCheck.Enabled OrElse form.iSpellAUT.Enabled)
+            form.BtnUndo.PerformClick()
+            Assert.Equal("abc", Document(form).Text)
             form.UnprotectDocumentItem1.PerformClick()
             Assert.False(Document(form).ReadOnly)
+            form.BtnUndo.PerformClick()
+            Assert.Equal("", Document(form).Text)
             Assert.True(form.iSpellCheck.Enabled AndAlso form.iSpellAUT.Enabled)
         End Using
     End Sub

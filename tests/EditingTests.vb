@@ -96,8 +96,6 @@ Public Class EditingTests
             box.Select(7, 0)
             form.BtnPaste.PerformClick()
             Assert.Equal("twoone two", box.Text)
-            form.BtnSelectAll.PerformClick()
-            Assert.Equal(box.TextLength, box.SelectionLength)
 
             box.Select(0, 0)
             form.BtnFind.PerformClick()
@@ -120,6 +118,13 @@ Public Class EditingTests
             Assert.Equal("twoone two", box.Text)
             form.BtnRedo.PerformClick()
             Assert.Equal("2one 2", box.Text)
+            box.AppendText(vbLf)
+            form.BtnSelectAll.PerformClick() ' the text ends in a line break
+            Assert.Equal(box.Text, box.SelectedText)
+            form.BtnCut.PerformClick()
+            Assert.Equal("", box.Text)
+            form.BtnUndo.PerformClick() ' exactly the text before
+            Assert.Equal("2one 2" & vbLf, box.Text)
         End Using
     End Sub
 

@@ -94,7 +94,8 @@ Namespace DevExpress.XtraEditors.Repository
                                         e.SuppressKeyPress = True
                                         Dim result As Object = Nothing
                                         Try
-                                            result = New System.Data.DataTable().Compute(box.Text, "")
+                                            ' Whole numbers are Int32 there, whose results overflow past 2,147,483,647: as Int64 they go on
+                                            result = New System.Data.DataTable().Compute(System.Text.RegularExpressions.Regex.Replace(box.Text, "(?<![\w.])\d+(?![\w.])", "Convert($0, 'System.Int64')"), "")
                                         Catch ex As Exception ' not arithmetic: the value stays
                                         End Try
                                         If IsNumeric(result) AndAlso Not TypeOf result Is String Then CommitValue(item, result)

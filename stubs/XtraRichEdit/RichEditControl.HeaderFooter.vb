@@ -46,10 +46,7 @@ Namespace DevExpress.XtraRichEdit
             If Not mEditingHeader.HasValue Then Return
             StoreHeaderFooter()
             mEditingHeader = Nothing
-            mTextBox.Rtf = mBodyRtf
-            ' Mono's RTF reader ends the text with a line break of its own: it goes again.
-            mTextBox.Select(mBodyText.Length, mTextBox.TextLength - mBodyText.Length)
-            mTextBox.SelectedText = ""
+            LoadRtf(mBodyRtf, mBodyText)
             mTextBox.ClearUndo()
             RaiseEvent FinishHeaderFooterEditing(Me, New HeaderFooterEditingEventArgs())
         End Sub

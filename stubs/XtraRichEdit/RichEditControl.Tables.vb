@@ -84,10 +84,13 @@ Namespace DevExpress.XtraRichEdit
             ReplaceText(t.Start, t.Length, String.Join(vbLf, t.Rows.Select(Function(r) "|" & String.Join("|", r) & "|")), caret)
         End Sub
 
+        ''' <summary>Replaces a part of the text as one change that Undo takes back.</summary>
         Private Sub ReplaceText(ByVal start As Integer, ByVal length As Integer, ByVal text As String, ByVal caret As Integer)
-            mTextBox.Select(start, length)
-            mTextBox.SelectedText = text
-            mTextBox.Select(caret, 0)
+            Change(Sub()
+                       mTextBox.Select(start, length)
+                       mTextBox.SelectedText = text
+                       mTextBox.Select(caret, 0)
+                   End Sub)
         End Sub
 
         Private Sub SelectInTable(ByVal range As Func(Of TextTable, Integer()))

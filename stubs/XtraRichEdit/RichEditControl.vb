@@ -54,8 +54,8 @@ Namespace DevExpress.XtraRichEdit
         Private ReadOnly mTextBox As New RichTextBox() With {.Dock = DockStyle.Fill, .HideSelection = False}
         Private mActiveView As RichEditView
         Private mFileName As String
-        ''' <summary>The documents before the changes that code made (Undo) and after those undone (Redo).</summary>
-        Private ReadOnly mUndo As New Stack(Of Tuple(Of String, Integer, Integer)), mRedo As New Stack(Of Tuple(Of String, Integer, Integer))
+        ''' <summary>The documents (RTF, selection, text) before the changes that code made (Undo) and after those undone (Redo).</summary>
+        Private ReadOnly mUndo As New Stack(Of Tuple(Of String, Integer, Integer, String)), mRedo As New Stack(Of Tuple(Of String, Integer, Integer, String))
         Private mChanging As Boolean
 
         ''' <summary>The sizes of the font size combo, which grow and shrink font step through.</summary>
@@ -142,8 +142,8 @@ Namespace DevExpress.XtraRichEdit
             Commands("FileOpen") = Sub(v) OpenDocument()
             Commands("FileSave") = Sub(v) SaveDocument(mFileName)
             Commands("FileSaveAs") = Sub(v) SaveDocument(Nothing)
-            Commands("Undo") = Sub(v) If box.CanUndo Then Quietly(AddressOf box.Undo) Else Restore(mUndo, mRedo)
-            Commands("Redo") = Sub(v) If box.CanRedo Then Quietly(AddressOf box.Redo) Else Restore(mRedo, mUndo)
+            Commands("Undo") = Sub(v) If Not box.ReadOnly Then If box.CanUndo Then Quietly(AddressOf box.Undo) Else Restore(mUndo, mRedo)
+            Commands("Redo") = Sub(v) If Not box.ReadOnly Then If box.CanRedo Then Quietly(AddressOf box.Redo) Else Restore(mRedo, mUndo)
             Edit("Cut", Sub(v) box.Cut())
             Commands("Copy") = Sub(v) box.Copy()
             Edit("Paste", Sub(v) box.Paste())
@@ -221,18 +221,32 @@ Namespace DevExpress.XtraRichEdit
             End Try
         End Sub
 
-        Private Function Snapshot() As Tuple(Of String, Integer, Integer)
-            Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectedText.Length)
+        Private Function Snapshot() As Tuple(Of String, Integer, Integer, String)
+            Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectedText.Length, mTextBox.Text)
         End Function
 
         ''' <summary>Goes back (or forth) to a kept document, keeping the present one the other way.</summary>
-        Private Sub Restore(ByVal from As Stack(Of Tuple(Of String, Integer, Integer)), ByVal into As Stack(Of Tuple(Of String, Integer, Integer)))
+        Private Sub Restore(ByVal from As Stack(Of Tuple(Of String, Integer, Integer, String)), ByVal into As Stack(Of Tuple(Of String, Integer, Integer, String)))
             If from.Count = 0 Then Return
             into.Push(Snapshot())
             Dim kept = from.Pop()
-            Quietly(Sub() mTextBox.Rtf = kept.Item1)
+            Quietly(Sub() LoadRtf(kept.Item1, kept.Item4))
             mTextBox.Select(kept.Item2, kept.Item3)
             mTextBox.ClearUndo()
+        End Sub
+
+        ''' <summary>
+        ''' Puts back a kept RTF and its text. Mono's RTF reader ends the text with a line break of its
+        ''' own, and its writer can leave out the last one: the text from where it differs is set again.
+        ''' </summary>
+        Private Sub LoadRtf(ByVal rtf As String, ByVal text As String)
+            mTextBox.Rtf = rtf
+            Dim loaded = mTextBox.Text, same = 0
+            Do While same < Math.Min(loaded.Length, text.Length) AndAlso loaded(same) = text(same)
+                same += 1
+            Loop
+            mTextBox.Select(same, loaded.Length - same)
+            mTextBox.SelectedText = text.Substring(same)
         End Sub
 
         Private Sub OpenDocument()
@@ -259,7 +273,11 @@ Namespace DevExpress.XtraRichEdit
                     fileName = dialog.FileName
                 End Using
             End If
-            mTextBox.SaveFile(fileName, If(IsPlainText(fileName), RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
+            If mEditingHeader.HasValue Then ' the body, set aside while the header or footer is edited
+                File.WriteAllText(fileName, If(IsPlainText(fileName), mBodyText, mBodyRtf))
+            Else
+                mTextBox.SaveFile(fileName, If(IsPlainText(fileName), RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
+            End If
             mFileName = fileName
         End Sub
 
@@ -391,7 +409,7 @@ Namespace DevExpress.XtraRichEdit.Commands
             mControl = control
         End Sub
         Public Sub Execute()
-            mControl.RichTextBox.SelectAll()
+            mControl.RichTextBox.Select(0, mControl.RichTextBox.TextLength) ' Mono's SelectAll selects nothing when the text ends in a line break
         End Sub
     End Class
 End Namespace
