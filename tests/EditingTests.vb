@@ -42,19 +42,22 @@ Public Class EditingTests
             box.SelectedText = "Hello"
             Modal.Answer(Sub(d) Modal.TypeFileName(d, rtf))
             form.BtnSave.PerformClick() ' never saved: asks for a name
-            box.SelectedText = " world"
+            box.SelectedText = " wörld"
             box.Select(0, 5)
             form.ToggleFontBoldItem1.PerformClick()
             form.BtnSave.PerformClick() ' named now: no dialog
             Assert.StartsWith("{\rtf", File.ReadAllText(rtf))
             Modal.Answer(Sub(d) Modal.TypeFileName(d, txt))
             form.BtnSaveAs.PerformClick()
-            Assert.Equal("Hello world", File.ReadAllText(txt).TrimEnd())
+            Assert.Equal("Hello wörld", File.ReadAllText(txt)) ' in UTF-8
 
-            form.BtnNew.PerformClick()
-            Modal.Answer(Sub(d) Modal.TypeFileName(d, rtf))
-            form.BtnOpen.PerformClick()
-            Assert.Equal("Hello world", box.Text.TrimEnd())
+            For Each again In {False, True} ' opened, saved and opened again: no line break added
+                form.BtnNew.PerformClick()
+                Modal.Answer(Sub(d) Modal.TypeFileName(d, rtf))
+                form.BtnOpen.PerformClick()
+                Assert.Equal("Hello wörld", box.Text)
+                form.BtnSave.PerformClick()
+            Next
             box.Select(0, 5)
             Assert.True(box.SelectionFont.Bold)
             box.Select(6, 5)
@@ -71,7 +74,7 @@ Public Class EditingTests
                          End Sub)
             form.BtnOpen.PerformClick()
             Assert.Contains("not a valid RTF", message)
-            Assert.Equal("Hello world", box.Text.TrimEnd())
+            Assert.Equal("Hello wörld", box.Text)
         End Using
         Directory.Delete(dir, True)
     End Sub
@@ -125,6 +128,32 @@ Public Class EditingTests
             Assert.Equal("", box.Text)
             form.BtnUndo.PerformClick() ' exactly the text before
             Assert.Equal("2one 2" & vbLf, box.Text)
+            box.Select(0, 2)
+            form.BtnCopy.PerformClick()
+            box.Select(6, 0) ' the end of the line before the last break
+            form.BtnPaste.PerformClick()
+            box.Select(box.TextLength, 0) ' the end of the text
+            form.BtnPaste.PerformClick()
+            Assert.Equal("2one 22o" & vbLf & "2o", box.Text)
+            form.BtnUndo.PerformClick()
+            Assert.Equal("2one 22o" & vbLf, box.Text)
+            form.BtnRedo.PerformClick()
+            Assert.Equal("2one 22o" & vbLf & "2o", box.Text)
+
+            form.BtnNew.PerformClick() ' typing, a command, typing: undone and redone
+            box.SelectedText = "abc"
+            form.BtnSelectAll.PerformClick()
+            form.ToggleFontBoldItem1.PerformClick()
+            box.Select(3, 0)
+            box.SelectedText = "def"
+            form.BtnUndo.PerformClick()
+            form.BtnUndo.PerformClick()
+            Assert.Equal("abc", box.Text)
+            form.BtnRedo.PerformClick()
+            form.BtnRedo.PerformClick()
+            Assert.Equal("abcdef", box.Text)
+            box.Select(0, 4)
+            Assert.True(box.SelectionFont.Bold)
         End Using
     End Sub
 

@@ -142,11 +142,11 @@ Namespace DevExpress.XtraRichEdit
             Commands("FileOpen") = Sub(v) OpenDocument()
             Commands("FileSave") = Sub(v) SaveDocument(mFileName)
             Commands("FileSaveAs") = Sub(v) SaveDocument(Nothing)
-            Commands("Undo") = Sub(v) If Not box.ReadOnly Then If box.CanUndo Then Quietly(AddressOf box.Undo) Else Restore(mUndo, mRedo)
-            Commands("Redo") = Sub(v) If Not box.ReadOnly Then If box.CanRedo Then Quietly(AddressOf box.Redo) Else Restore(mRedo, mUndo)
+            Commands("Undo") = Sub(v) If Not box.ReadOnly Then If box.CanUndo Then UndoTyping() Else Restore(mUndo, mRedo)
+            Commands("Redo") = Sub(v) If Not box.ReadOnly Then If mRedo.Count > 0 Then Restore(mRedo, mUndo) Else If box.CanRedo Then Quietly(AddressOf box.Redo)
             Edit("Cut", Sub(v) box.Cut())
             Commands("Copy") = Sub(v) box.Copy()
-            Edit("Paste", Sub(v) box.Paste())
+            Edit("Paste", Sub(v) Paste())
             Commands("Find") = Sub(v) FindReplaceForm.Open(Me, False)
             Commands("Replace") = Sub(v) FindReplaceForm.Open(Me, True)
 
@@ -225,6 +225,15 @@ Namespace DevExpress.XtraRichEdit
             Return Tuple.Create(mTextBox.Rtf, mTextBox.SelectionStart, mTextBox.SelectedText.Length, mTextBox.Text)
         End Function
 
+        ''' <summary>
+        ''' Takes back typing from the box's own history, keeping the document before for Redo: the
+        ''' next Undo may go on to a kept document, whose loading ends the box's own redo history.
+        ''' </summary>
+        Private Sub UndoTyping()
+            mRedo.Push(Snapshot())
+            Quietly(AddressOf mTextBox.Undo)
+        End Sub
+
         ''' <summary>Goes back (or forth) to a kept document, keeping the present one the other way.</summary>
         Private Sub Restore(ByVal from As Stack(Of Tuple(Of String, Integer, Integer, String)), ByVal into As Stack(Of Tuple(Of String, Integer, Integer, String)))
             If from.Count = 0 Then Return
@@ -241,6 +250,11 @@ Namespace DevExpress.XtraRichEdit
         ''' </summary>
         Private Sub LoadRtf(ByVal rtf As String, ByVal text As String)
             mTextBox.Rtf = rtf
+            MatchText(text)
+        End Sub
+
+        ''' <summary>Sets the text again from the first character where the box's text differs from text.</summary>
+        Private Sub MatchText(ByVal text As String)
             Dim loaded = mTextBox.Text, same = 0
             Do While same < Math.Min(loaded.Length, text.Length) AndAlso loaded(same) = text(same)
                 same += 1
@@ -259,6 +273,8 @@ Namespace DevExpress.XtraRichEdit
                 ResetDocument()
                 ClearHeaderFooter()
                 If plain Then mTextBox.Text = text Else mTextBox.Rtf = text
+                ' Mono's RTF reader makes a line break of the \par that closes the last paragraph too
+                If Not plain AndAlso mTextBox.Text.EndsWith(vbLf) Then MatchText(mTextBox.Text.Remove(mTextBox.TextLength - 1))
                 mTextBox.Select(0, 0)
                 mTextBox.ClearUndo()
                 mFileName = dialog.FileName
@@ -275,8 +291,10 @@ Namespace DevExpress.XtraRichEdit
             End If
             If mEditingHeader.HasValue Then ' the body, set aside while the header or footer is edited
                 File.WriteAllText(fileName, If(IsPlainText(fileName), mBodyText, mBodyRtf))
+            ElseIf IsPlainText(fileName) Then ' in UTF-8, as Open reads it (Mono's SaveFile writes ASCII)
+                File.WriteAllText(fileName, mTextBox.Text)
             Else
-                mTextBox.SaveFile(fileName, If(IsPlainText(fileName), RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
+                mTextBox.SaveFile(fileName, RichTextBoxStreamType.RichText)
             End If
             mFileName = fileName
         End Sub
@@ -370,6 +388,39 @@ Namespace DevExpress.XtraRichEdit
                 mTextBox.SelectionColor = color
             Next
             mTextBox.Select(start, text.Length)
+        End Sub
+
+        ''' <summary>
+        ''' Pastes the clipboard's text, then gives each run of one font and colour in it the font and
+        ''' colour it has in the clipboard's RTF. Mono's RichTextBox inserts RTF badly: at the end of the
+        ''' text it adds a line break, at the end of the line before the last break it throws, and it
+        ''' can give the text after what it inserts the inserted formatting.
+        ''' </summary>
+        Private Sub Paste()
+            If Not Clipboard.ContainsText() Then Return
+            Dim start = mTextBox.SelectionStart, text = Clipboard.GetText()
+            mTextBox.SelectedText = text
+            If Clipboard.ContainsText(TextDataFormat.Rtf) Then
+                Using clip As New RichTextBox() With {.Rtf = Clipboard.GetText(TextDataFormat.Rtf)}
+                    Dim length = Math.Min(text.Length, clip.TextLength), i = 0
+                    Do While i < length
+                        clip.Select(i, 1)
+                        Dim font = clip.SelectionFont, color = clip.SelectionColor, j = i + 1
+                        Do While j < length AndAlso text(i) <> vbLf AndAlso text(j) <> vbLf ' a break ends a run
+                            clip.Select(j, 1)
+                            If Not font.Equals(clip.SelectionFont) OrElse color <> clip.SelectionColor Then Exit Do
+                            j += 1
+                        Loop
+                        If text(i) <> vbLf Then
+                            mTextBox.Select(start + i, j - i)
+                            mTextBox.SelectionFont = font
+                            mTextBox.SelectionColor = color
+                        End If
+                        i = j
+                    Loop
+                End Using
+            End If
+            mTextBox.Select(start + text.Length, 0)
         End Sub
 
         Private Sub PickColor(ByVal current As Color, ByVal apply As Action(Of Color))
