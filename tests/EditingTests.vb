@@ -14,6 +14,13 @@ Public Class EditingTests
         Return control.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 
+    ''' <summary>Keys pressed in the document: Mono's RichTextBox leaves to itself those its KeyDown doesn't handle.</summary>
+    Private Shared Function Press(ByVal box As RichTextBox, ByVal keys As Keys) As Boolean
+        Dim e As New KeyEventArgs(keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
+        Return e.Handled
+    End Function
+
     <Fact>
     Public Sub NewEmptiesTextAndFormatting()
         Using form = AppStart.StartMainForm()
@@ -130,14 +137,14 @@ Public Class EditingTests
             Assert.Equal("2one 2" & vbLf, box.Text)
             box.Select(0, 2)
             form.BtnCopy.PerformClick()
-            box.Select(6, 0) ' the end of the line before the last break
-            form.BtnPaste.PerformClick()
+            box.Select(6, 0) ' the end of the line before the last break; the keys run the commands
+            Assert.True(Press(box, Keys.Control Or Keys.V))
             box.Select(box.TextLength, 0) ' the end of the text
-            form.BtnPaste.PerformClick()
+            Press(box, Keys.Shift Or Keys.Insert)
             Assert.Equal("2one 22o" & vbLf & "2o", box.Text)
-            form.BtnUndo.PerformClick()
+            Press(box, Keys.Control Or Keys.Z)
             Assert.Equal("2one 22o" & vbLf, box.Text)
-            form.BtnRedo.PerformClick()
+            Press(box, Keys.Control Or Keys.Y)
             Assert.Equal("2one 22o" & vbLf & "2o", box.Text)
 
             form.BtnNew.PerformClick() ' typing, a command, typing: undone and redone

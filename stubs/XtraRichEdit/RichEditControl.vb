@@ -61,11 +61,20 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>The sizes of the font size combo, which grow and shrink font step through.</summary>
         Friend Shared ReadOnly FontSizes As Single() = {8, 9, 10, 11, 12, 14, 16, 18, 20, 22, 24, 26, 28, 36, 48, 72}
         Private Const FileFilter As String = "Rich Text Format (*.rtf)|*.rtf|Plain Text (*.txt)|*.txt|All Files (*.*)|*.*"
+        ''' <summary>The keys in the document that run this control's commands instead of the box's own handling.</summary>
+        Private Shared ReadOnly CommandKeys As New Dictionary(Of Keys, String) From {
+            {Keys.Control Or Keys.V, "Paste"}, {Keys.Shift Or Keys.Insert, "Paste"}, {Keys.Control Or Keys.Z, "Undo"}, {Keys.Control Or Keys.Y, "Redo"}}
 
         Public Sub New()
             Controls.Add(mTextBox)
             ' What the user types next can't be redone over
             AddHandler mTextBox.TextChanged, Sub(s, e) If Not mChanging Then mRedo.Clear()
+            AddHandler mTextBox.KeyDown, Sub(s, e)
+                                             Dim command As String = Nothing
+                                             If Not CommandKeys.TryGetValue(e.KeyData, command) Then Return
+                                             e.Handled = True
+                                             RunCommand(command, Nothing)
+                                         End Sub
             RegisterEditingCommands()
             RegisterTableCommands()
             RegisterHeaderFooterCommands()
@@ -143,7 +152,7 @@ Namespace DevExpress.XtraRichEdit
             Commands("FileSave") = Sub(v) SaveDocument(mFileName)
             Commands("FileSaveAs") = Sub(v) SaveDocument(Nothing)
             Commands("Undo") = Sub(v) If Not box.ReadOnly Then If box.CanUndo Then UndoTyping() Else Restore(mUndo, mRedo)
-            Commands("Redo") = Sub(v) If Not box.ReadOnly Then If mRedo.Count > 0 Then Restore(mRedo, mUndo) Else If box.CanRedo Then Quietly(AddressOf box.Redo)
+            Commands("Redo") = Sub(v) If Not box.ReadOnly Then Restore(mRedo, mUndo)
             Edit("Cut", Sub(v) box.Cut())
             Commands("Copy") = Sub(v) box.Copy()
             Edit("Paste", Sub(v) Paste())
