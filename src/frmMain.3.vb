@@ -61,7 +61,7 @@ Partial Public Class frmMain
             For Each DicName As String In Dicts
                 ' The test is case-sensitive. Custom_ word lists get no menu item because they are
                 ' loaded with their language.
-                If DicName.EndsWith(".dic") AndAlso DicName.Contains("Custom") = False Then
+                If DicName.EndsWith(".dic") AndAlso Path.GetFileName(DicName).Contains("Custom") = False Then
                     Dim barCheckItem1 As New DevExpress.XtraBars.BarCheckItem()
                     barCheckItem1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
                     barCheckItem1.Caption = GetCaptionByFileName(Path.GetFileNameWithoutExtension(DicName))
@@ -95,8 +95,8 @@ Partial Public Class frmMain
         Return "Unknown Dictonary"
     End Function
     ''' <summary>
-    ''' Only en_US and af_ZA map to a culture. Every other name, en_ZA included, gets
-    ''' InvariantCulture.
+    ''' en_US and af_ZA are matched by substring. Any other name that is a culture's, such as
+    ''' en_ZA, gets that culture, and the rest get InvariantCulture.
     ''' </summary>
     Private Function GetCultureByName(sC As String) As CultureInfo
         If sC.Contains("en_US") Then
@@ -104,7 +104,8 @@ Partial Public Class frmMain
         ElseIf sC.Contains("af_ZA") Then
             Return New CultureInfo("af-ZA")
         Else
-            Return CultureInfo.InvariantCulture
+            Dim named As CultureInfo = Array.Find(CultureInfo.GetCultures(CultureTypes.AllCultures), Function(c) c.Name = sC.Replace("_", "-"))
+            Return If(named, CultureInfo.InvariantCulture)
         End If
 
     End Function

@@ -70,29 +70,48 @@ Public Class SpellingTests
 
     <Fact>
     Public Sub LanguageMenuLoadsEachLanguageOnceAndSwitchesTheChecker()
-        Using form = AppStart.StartMainForm()
-            Dim items = form.mSpellLng.ItemLinks.Select(Function(l) CType(l.Item, BarCheckItem)).ToList()
-            Assert.Equal({"Afrikaans", "English (United States)"}, items.Select(Function(i) i.Caption).OrderBy(Function(c) c))
-            Dim afrikaans = items.Single(Function(i) i.Caption = "Afrikaans")
-            Dim english = items.Single(Function(i) i.Caption <> "Afrikaans")
-            Dim seen As New List(Of String)
-            For Each item In {afrikaans, english, afrikaans}
-                Respond(seen, "OK")
-                item.PerformClick()
-            Next
-            Assert.Equal({"Afrikaans", "English (United States)", "Afrikaans"}, seen)
-            Assert.True(afrikaans.Checked)
-            Assert.False(english.Checked)
-            Dim af As New CultureInfo("af-ZA")
-            Assert.Equal(af, form.CoreSpellChk.Culture)
-            Assert.Equal(2, form.CoreDicStorage.Dictionaries.Where(Function(d) d.Culture.Equals(af)).Count())
+        ' A language that the build doesn't ship, named by its culture.
+        Dim folder = Path.Combine(Application.StartupPath, "Dictionaries")
+        For Each ext In {".dic", ".aff"}
+            File.Copy(Path.Combine(folder, "en_US" & ext), Path.Combine(folder, "en_ZA" & ext), True)
+        Next
+        Try
+            Using form = AppStart.StartMainForm()
+                Dim items = form.mSpellLng.ItemLinks.Select(Function(l) CType(l.Item, BarCheckItem)).ToList()
+                Assert.Equal({"Afrikaans", "English (South African)", "English (United States)"}, items.Select(Function(i) i.Caption).OrderBy(Function(c) c))
+                Dim afrikaans = items.Single(Function(i) i.Caption = "Afrikaans")
+                Dim english = items.Single(Function(i) i.Caption = "English (United States)")
+                Dim seen As New List(Of String)
+                For Each item In {afrikaans, english, afrikaans}
+                    Respond(seen, "OK")
+                    item.PerformClick()
+                Next
+                Assert.Equal({"Afrikaans", "English (United States)", "Afrikaans"}, seen)
+                Assert.True(afrikaans.Checked)
+                Assert.False(english.Checked)
+                Dim af As New CultureInfo("af-ZA")
+                Assert.Equal(af, form.CoreSpellChk.Culture)
+                Assert.Equal(2, form.CoreDicStorage.Dictionaries.Where(Function(d) d.Culture.Equals(af)).Count())
 
-            Document(form).Text = "Goeie more, hoe gaan dit met jou?"
-            seen.Clear()
-            Respond(seen, "OK")
-            form.iSpellCheck.PerformClick()
-            Assert.Equal({"The spelling check is complete."}, seen)
-        End Using
+                Document(form).Text = "Goeie more, hoe gaan dit met jou?"
+                seen.Clear()
+                Respond(seen, "OK")
+                form.iSpellCheck.PerformClick()
+                Assert.Equal({"The spelling check is complete."}, seen)
+
+                Respond(seen, "OK")
+                items.Single(Function(i) i.Caption = "English (South African)").PerformClick()
+                Assert.Equal(New CultureInfo("en-ZA"), form.CoreSpellChk.Culture)
+                Document(form).Text = "Good day"
+                seen.Clear()
+                Respond(seen, "OK")
+                form.iSpellCheck.PerformClick()
+                Assert.Equal({"The spelling check is complete."}, seen)
+            End Using
+        Finally
+            File.Delete(Path.Combine(folder, "en_ZA.dic"))
+            File.Delete(Path.Combine(folder, "en_ZA.aff"))
+        End Try
     End Sub
 
     <Fact>
