@@ -46,7 +46,7 @@ Partial Public Class frmMain
         Splash.UpdateProgress("Loading Dictionaries...", 80)
         Me.LoadDictionaries()
         Splash.UpdateProgress("Launching Verbum...", 100)
-        HFBar.Visible() = False
+        HFBar.Visible = False
         DocMain.Focus()
     End Sub
     Public Sub LoadDictionaries()
@@ -198,10 +198,10 @@ Partial Public Class frmMain
     Private Sub UpdateZoomTrackbarCore(ByVal zoomFactor As Single)
         ' Factor to percent, for example 1.25 gives 125. Math.Round rounds halves to even, so
         ' 0.625 gives 62.
-        zoomTrackBar.EditValue = CInt(Fix(Math.Round(CDbl((zoomFactor * 100)))))
+        zoomTrackBar.EditValue = CInt(Math.Round(zoomFactor * 100))
     End Sub
     Private Sub UpdateZoomCaption(ByVal zoomFactor As Single)
-        BtnZoom.Caption = String.Format("{0}%", CInt(Fix(Math.Round(CDbl((zoomFactor * 100))))))
+        BtnZoom.Caption = String.Format("{0}%", CInt(Math.Round(zoomFactor * 100)))
     End Sub
     Private Sub SubscribeZoomChangedEvent()
         AddHandler DocMain.ZoomChanged, New EventHandler(AddressOf OnZoomChanged)
@@ -238,7 +238,7 @@ Partial Public Class frmMain
         UnsubcribeZoomChangedEvent()
 
         ' Percent to factor, for example 150 gives 1.5.
-        DocMain.ActiveView.ZoomFactor = Fix(value) / 100.0F
+        DocMain.ActiveView.ZoomFactor = value / 100.0F
         SubscribeZoomChangedEvent()
     End Sub
     Private Sub UnsubcribeZoomChangedEvent()
@@ -249,7 +249,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub DocMain_GotFocus(sender As Object, e As EventArgs) Handles DocMain.GotFocus
-        TableBar.Visible() = DocMain.IsSelectionInTable()
+        TableBar.Visible = DocMain.IsSelectionInTable()
 
     End Sub
 #End Region
