@@ -235,13 +235,13 @@ Partial Public Class frmMain
         ' Detached so that setting ZoomFactor does not call back into the trackbar.
         ' DocMain_ZoomChanged is wired by Handles and stays attached, so the caption still
         ' updates.
-        UnsubcribeZoomChangedEvent()
+        UnsubscribeZoomChangedEvent()
 
         ' Percent to factor, for example 150 gives 1.5.
         DocMain.ActiveView.ZoomFactor = value / 100.0F
         SubscribeZoomChangedEvent()
     End Sub
-    Private Sub UnsubcribeZoomChangedEvent()
+    Private Sub UnsubscribeZoomChangedEvent()
         RemoveHandler DocMain.ZoomChanged, New EventHandler(AddressOf OnZoomChanged)
     End Sub
     Private Sub DocMain_ZoomChanged(sender As Object, e As EventArgs) Handles DocMain.ZoomChanged
